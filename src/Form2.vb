@@ -46,7 +46,7 @@ Public Class Form2
             line3 = LineInput(1)
             line4 = LineInput(1)
             line5 = LineInput(1)
-            ' A file with fewer than nine lines makes LineInput fail at end of file, which goes to
+            ' A file with fewer than eight lines makes LineInput fail at end of file, which goes to
             ' case1.
             line6 = LineInput(1)
         Catch
