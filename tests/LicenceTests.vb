@@ -1,5 +1,6 @@
 Public Class LicenceTests
     Private Shared ReadOnly Licensee() As String = {"Jane Doe", "Acme Labs", "1 Main St", "Anytown ST", "00000"}
+    Private Shared ReadOnly WellFormed() As String = {"skipped", "skipped"}.Concat(Licensee).Concat({"serial"}).ToArray()
 
     ' Runs xdotool with the arguments and returns what it printed, or nothing after 30 seconds.
     Private Shared Function Xdotool(ByVal arguments As String) As String
@@ -31,7 +32,7 @@ Public Class LicenceTests
 
     <Fact>
     Public Sub WellFormedFileShowsLicenseeAndStandInRefuses()
-        Dim windows() As String = WindowsBesideBox({"skipped", "skipped"}.Concat(Licensee).Concat({"serial"}).ToArray(), "Bad license file.")
+        Dim windows() As String = WindowsBesideBox(WellFormed, "Bad license file.")
         Assert.Subset(New HashSet(Of String)(windows), New HashSet(Of String)(Licensee))
         Assert.DoesNotContain("skipped", windows)
     End Sub
@@ -42,7 +43,7 @@ Public Class LicenceTests
         Dim shortFile() As String = WindowsBesideBox({"skipped", "skipped"}.Concat(Licensee).ToArray(), "File not found.")
         Assert.DoesNotContain("Jane Doe", shortFile)
         ' Without the library the fields are read and shown, then case6 ends the program.
-        Dim noLibrary() As String = WindowsBesideBox({"skipped", "skipped"}.Concat(Licensee).Concat({"serial"}).ToArray(), "File not found.", False)
+        Dim noLibrary() As String = WindowsBesideBox(WellFormed, "File not found.", False)
         Assert.Contains("Jane Doe", noLibrary)
     End Sub
 End Class
