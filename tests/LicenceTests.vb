@@ -40,7 +40,7 @@ Public Class LicenceTests
     <Fact>
     Public Sub MissingOrShortFileAndMissingLibraryEndInFileNotFound()
         WindowsBesideBox(Nothing, "File not found.")
-        Dim shortFile() As String = WindowsBesideBox({"skipped", "skipped"}.Concat(Licensee).ToArray(), "File not found.")
+        Dim shortFile() As String = WindowsBesideBox(WellFormed.Take(WellFormed.Length - 1).ToArray(), "File not found.")
         Assert.DoesNotContain("Jane Doe", shortFile)
         ' Without the library the fields are read and shown, then case6 ends the program.
         Dim noLibrary() As String = WindowsBesideBox(WellFormed, "File not found.", False)
